@@ -4,9 +4,11 @@
 Public MustInherit Class ProgramTest
     Protected Said As New List(Of String) ' the text of each dialog answered, in order
     Protected Main As Form1
+    Private Shared Clicker As Timer ' answers the dialogs of one test only
 
     ' Factory settings, a new working folder, the main window shown as My.Application shows it
     Sub New()
+        Clicker?.Stop()
         For Each Open As Form In Application.OpenForms.OfType(Of SettingsForm)().ToList() ' its closing shows the main window again
             Open.Close()
         Next
@@ -32,7 +34,8 @@ Public MustInherit Class ProgramTest
     ' Each answer presses a button of the next dialog that opens; "text|OK" types text into it first
     Protected Sub Answer(ParamArray Answers() As String)
         Dim Pending As New Queue(Of String)(Answers)
-        Dim Clicker As New Timer With {.Interval = 100}
+        Clicker?.Stop()
+        Clicker = New Timer With {.Interval = 100}
         AddHandler Clicker.Tick,
             Sub()
                 Dim Dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(Open) Open.Modal)
