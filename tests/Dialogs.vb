@@ -6,7 +6,7 @@ Public MustInherit Class ProgramTest
     Protected Main As Form1
     Private Shared Clicker As Timer ' answers the dialogs of one test only
 
-    ' Factory settings, a new working folder, the main window shown as My.Application shows it
+    ' Closes what an earlier test left open, then factory settings and a new working folder
     Sub New()
         Clicker?.Stop()
         For Each Open As Form In Application.OpenForms.OfType(Of SettingsForm)().ToList() ' its closing shows the main window again
@@ -19,6 +19,7 @@ Public MustInherit Class ProgramTest
         My.MySettings.Default.Reset()
     End Sub
 
+    ' Shows the main window as My.Application does
     Protected Sub ShowMain()
         Main = My.MyProject.Forms.Form1
         Main.Show()
