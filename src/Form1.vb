@@ -36,6 +36,7 @@ Public Class Form1
 
     Public Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click ' Save the transactions and the setting
         Dim Lists() As ListBox = {ListBox1, ListBox2, ListBox3}
+        My.Computer.FileSystem.CreateDirectory(My.Computer.FileSystem.CurrentDirectory & "\Data")
         For i As Integer = 0 To 2
             IO.File.WriteAllLines(My.Computer.FileSystem.CurrentDirectory & DataFiles(i), Lists(i).Items.Cast(Of String)())
         Next

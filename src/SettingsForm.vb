@@ -243,6 +243,7 @@ Public Class SettingsForm
             Form1.ListBox2.Items.Clear()
             Form1.ListBox3.Items.Clear()
             Try
+                My.Computer.FileSystem.CreateDirectory(My.Computer.FileSystem.CurrentDirectory & "\Data")
                 Using writer As New StreamWriter(My.Computer.FileSystem.CurrentDirectory & "\Data\CashInTransaction.ini", False)
                     For Each itm As String In Form1.ListBox1.Items
                         writer.WriteLine(itm)
@@ -259,6 +260,8 @@ Public Class SettingsForm
                     Next
                 End Using
             Catch ex As Exception
+                MsgBox("Something went wrong with internal structures of program!", vbExclamation)
+                Exit Sub
             End Try
             Form1.Label10.Text = "Reset"
             Application.Restart()
@@ -276,7 +279,7 @@ Public Class SettingsForm
             End If
         Catch ex As Exception
             MsgBox("Please select valid image file!", vbExclamation)
-            OpenFileDialog1.ShowDialog()
+            Call PictureBox2_Click(sender, e)
         End Try
     End Sub
 
@@ -285,6 +288,7 @@ Public Class SettingsForm
             Reason = "Password change Theme no change"
             SetPassword()
         Else
+            Reason = ""
             Call SetPassword()
             If Reason = "Fail" Then
                 Exit Sub
@@ -513,6 +517,7 @@ Public Class SettingsForm
                         My.Settings.InitialGoal = RestoreCommandLine.Lines(11).ToString
 
                         RestoreCommandLine.Clear()
+                        My.Computer.FileSystem.CreateDirectory(CurrentDirectory & "\Data")
                         RestoreCommandLine.Text = File.ReadAllText(Path & "1.asmb")
                         RestoreCommandLine.Text = MessageTransposition(RestoreCommandLine.Text, False)
                         File.WriteAllText(CurrentDirectory & "\Data\CashInTransaction.ini", RestoreCommandLine.Text)
@@ -537,9 +542,9 @@ Public Class SettingsForm
                         MsgBox("Sorry for inconvenience! Your backup file is corrupted!", vbExclamation)
                     End Try
                     Exit Sub
-                Else
-                    MsgBox("Please choose your backup location!", vbExclamation)
                 End If
+            Else
+                MsgBox("Please choose your backup location!", vbExclamation)
             End If
         End If
     End Sub
