@@ -10,7 +10,6 @@ Public Class Form1
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim Lists() As ListBox = {ListBox1, ListBox2, ListBox3}
-        My.Computer.FileSystem.CreateDirectory(My.Computer.FileSystem.CurrentDirectory & "\Data")
         For i As Integer = 0 To 2
             If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.CurrentDirectory & DataFiles(i)) Then
                 Lists(i).Items.AddRange(IO.File.ReadAllLines(My.Computer.FileSystem.CurrentDirectory & DataFiles(i)))
