@@ -3,7 +3,7 @@ Imports System.IO
 Public Class SettingsForm
     Dim mover As Boolean
     Dim s As String
-    Dim t, w As Integer
+    Dim offsetY, offsetX As Integer
     Dim ProfilePic As String = My.Settings.ProfilePic
     Dim Reason As String
     Dim ChkXOR As New CheckBox
@@ -15,8 +15,8 @@ Public Class SettingsForm
         Panel1.MouseDown
 
         mover = True
-        w = e.X
-        t = e.Y
+        offsetX = e.X
+        offsetY = e.Y
 
     End Sub
 
@@ -24,8 +24,8 @@ Public Class SettingsForm
         Panel1.MouseMove
 
         If mover Then
-            Me.Top = Me.Top + e.Y - t
-            Me.Left = Me.Left + e.X - w
+            Me.Top = Me.Top + e.Y - offsetY
+            Me.Left = Me.Left + e.X - offsetX
         End If
 
     End Sub
