@@ -504,17 +504,17 @@ Public Class SettingsForm
                         RestoreCommandLine.Clear()
                         RestoreCommandLine.Text = File.ReadAllText(Path & "4.asmb")
                         RestoreCommandLine.Text = MessageTransposition(RestoreCommandLine.Text, False)
-                        My.Settings.UserName = RestoreCommandLine.Lines(0).ToString
-                        My.Settings.NickName = RestoreCommandLine.Lines(1).ToString
-                        My.Settings.ProfilePic = RestoreCommandLine.Lines(2).ToString
-                        My.Settings.LastTransaction = RestoreCommandLine.Lines(3).ToString
-                        My.Settings.Theme = RestoreCommandLine.Lines(4).ToString
-                        My.Settings.GoalReason = RestoreCommandLine.Lines(5).ToString
-                        My.Settings.Password = RestoreCommandLine.Lines(6).ToString
-                        My.Settings.Cash = RestoreCommandLine.Lines(8).ToString
-                        My.Settings.InitialCash = RestoreCommandLine.Lines(9).ToString
-                        My.Settings.Goal = RestoreCommandLine.Lines(10).ToString
-                        My.Settings.InitialGoal = RestoreCommandLine.Lines(11).ToString
+                        My.Settings.UserName = RestoreCommandLine.Lines(0)
+                        My.Settings.NickName = RestoreCommandLine.Lines(1)
+                        My.Settings.ProfilePic = RestoreCommandLine.Lines(2)
+                        My.Settings.LastTransaction = RestoreCommandLine.Lines(3)
+                        My.Settings.Theme = RestoreCommandLine.Lines(4)
+                        My.Settings.GoalReason = RestoreCommandLine.Lines(5)
+                        My.Settings.Password = RestoreCommandLine.Lines(6)
+                        My.Settings.Cash = RestoreCommandLine.Lines(8)
+                        My.Settings.InitialCash = RestoreCommandLine.Lines(9)
+                        My.Settings.Goal = RestoreCommandLine.Lines(10)
+                        My.Settings.InitialGoal = RestoreCommandLine.Lines(11)
 
                         RestoreCommandLine.Clear()
                         My.Computer.FileSystem.CreateDirectory(CurrentDirectory & "\Data")
